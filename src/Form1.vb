@@ -46,6 +46,43 @@ Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' Says a total in words: the whole cedis, then the pesewas (the two decimal places, rounded)
+    ''' when there are any. For example, 1250.3 gives "One Thousand Two Hundred Fifty Cedis and
+    ''' Thirty Pesewas", and 0.7 gives "Seventy Pesewas".
+    ''' </summary>
+    Function NumberToWord(amount As Double) As String
+        Dim allPesewas As Long = Math.Round(amount * 100)
+        Dim cedis As Long = allPesewas \ 100
+        Dim pesewas As Long = allPesewas Mod 100
+
+        If cedis = 0 Then Return WholeNumberToWord(pesewas) & " Pesewas"
+        NumberToWord = WholeNumberToWord(cedis) & " Cedis"
+        If pesewas > 0 Then NumberToWord &= " and " & WholeNumberToWord(pesewas) & " Pesewas"
+    End Function
+
+    ''' <summary>
+    ''' Says a whole number in words, each word capitalised, up to the billions. For example,
+    ''' 2000015 gives "Two Million Fifteen".
+    ''' </summary>
+    Private Function WholeNumberToWord(number As Long) As String
+        Dim ones() As String = {"", "One", "Two", "Three", "Four", "Five", "Six", "Seven", "Eight", "Nine", "Ten",
+            "Eleven", "Twelve", "Thirteen", "Fourteen", "Fifteen", "Sixteen", "Seventeen", "Eighteen", "Nineteen"}
+        Dim tens() As String = {"", "", "Twenty", "Thirty", "Forty", "Fifty", "Sixty", "Seventy", "Eighty", "Ninety"}
+        Dim scaleNames() As String = {"Billion", "Million", "Thousand", "Hundred"}
+        Dim scaleSizes() As Long = {1000000000, 1000000, 1000, 100}
+
+        ' Each scale says its count, then its name, then the rest below it.
+        For i = 0 To scaleSizes.Length - 1
+            If number >= scaleSizes(i) Then
+                Return Trim(WholeNumberToWord(number \ scaleSizes(i)) & " " & scaleNames(i) & " " &
+                    WholeNumberToWord(number Mod scaleSizes(i)))
+            End If
+        Next
+        If number < 20 Then Return ones(number)
+        Return Trim(tens(number \ 10) & " " & ones(number Mod 10))
+    End Function
+
 
     Sub CurrencyConverterMethod()
         ' The placeholder must match the combo boxes' designer Text exactly, or an unselected box

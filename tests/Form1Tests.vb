@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Money_Calculator
-
 ''' <summary>
 ''' Drives the program's window as a user does: counts typed into the boxes, the "C" label, the
 ''' currency boxes and the gear button.

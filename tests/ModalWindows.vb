@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' The window tests share one display and open modal windows: they run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 

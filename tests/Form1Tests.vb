@@ -47,16 +47,16 @@ Public Class Form1Tests
 
     <Fact>
     Sub TheTotalIsSaidInWords()
-        Assert.Equal("Six Hundred Two Cedis", WordsFor(New Form1, {"3", "", "", "", "", "", "", "", "4"}))
-        Assert.Equal("One Thousand Two Hundred Fifty Cedis and Thirty Pesewas", WordsFor(New Form1, {"6", "", "1", "", "", "", "", "", "", "", "3"}))
-        Assert.Equal("Seventy Pesewas", WordsFor(New Form1, {"", "", "", "", "", "", "", "", "", "", "7"}))
-        Assert.Equal("Two Hundred Thirteen Cedis", WordsFor(New Form1, {"1", "", "", "", "1", "", "1", "1"}))
-        Assert.Equal("Two Million Fifteen Cedis", WordsFor(New Form1, {"10000", "", "", "", "1", "1"}))
+        Assert.Equal("Six Hundred Two Cedis", WordsFor({"3", "", "", "", "", "", "", "", "4"}))
+        Assert.Equal("One Thousand Two Hundred Fifty Cedis and Thirty Pesewas", WordsFor({"6", "", "1", "", "", "", "", "", "", "", "3"}))
+        Assert.Equal("Seventy Pesewas", WordsFor({"", "", "", "", "", "", "", "", "", "", "7"}))
+        Assert.Equal("Two Hundred Thirteen Cedis", WordsFor({"1", "", "", "", "1", "", "1", "1"}))
+        Assert.Equal("Two Million Fifteen Cedis", WordsFor({"10000", "", "", "", "1", "1"}))
     End Sub
 
     ''' <summary>Types the counts, from GHȻ 200 down, into the window's count boxes and reads the words.</summary>
-    Private Function WordsFor(window As Form1, counts As String()) As String
-        Using window
+    Private Function WordsFor(counts As String()) As String
+        Using window As New Form1
             Dim boxes = {window.Input_Txt_200_cedis, window.Input_Txt_100_cedis, window.Input_Txt_50_cedis,
                 window.Input_Txt_20_cedis, window.Input_Txt_10_cedis, window.Input_Txt_5_cedis, window.Input_Txt_2_cedis,
                 window.Input_Txt_1_cedis, window.Input_Txt_50_pass, window.Input_Txt_20_pass, window.Input_Txt_10_pass}

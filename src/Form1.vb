@@ -95,6 +95,7 @@ Public Class Form1
         ' The amount text is converted implicitly in each product below. For example, 100 GHȻ
         ' gives 17 US Dollar, and converting that back gives 98.77 GHȻ.
         If IsNumeric(Txt_InitialAmt.Text) Then
+            Txt_Comment.Text = ""
             Dim calculationResult As Decimal
             If CBox_InitialCurrency.Text = "GHȻ" And CBox_FinalCurrency.Text = "US Dollar" Then
                 calculationResult = 0.17 * Txt_InitialAmt.Text 'convert GHS to USD
@@ -140,8 +141,7 @@ Public Class Form1
                 Txt_FinalAmt.Text = Math.Round(calculationResult, 3)
             End If
         Else
-            ' This message is only cleared by Reset, so it stays after later successful
-            ' conversions.
+            ' The next successful conversion clears this message.
             Txt_Comment.Text = "Input should be numeric"
         End If
 

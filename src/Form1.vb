@@ -149,13 +149,15 @@ Public Class Form1
 
     ''' <summary>
     ''' A blank or non-numeric entry is replaced with 0. That raises TextChanged again, and the 0
-    ''' then passes the check and recalculates.
+    ''' then passes the check and recalculates. The 0 is then selected, so the next digit typed
+    ''' replaces it.
     ''' </summary>
     Private Sub Input_Txt_200_cedis_TextChanged(sender As Object, e As EventArgs) Handles Input_Txt_200_cedis.TextChanged
         If IsNumeric(Input_Txt_200_cedis.Text) Then
             CalculateMethod()
         Else
             Input_Txt_200_cedis.Text = 0
+            Input_Txt_200_cedis.SelectAll()
         End If
     End Sub
 
@@ -164,6 +166,7 @@ Public Class Form1
             CalculateMethod()
         Else
             Input_Txt_100_cedis.Text = 0
+            Input_Txt_100_cedis.SelectAll()
         End If
     End Sub
 
@@ -172,6 +175,7 @@ Public Class Form1
             CalculateMethod()
         Else
             Input_Txt_50_cedis.Text = 0
+            Input_Txt_50_cedis.SelectAll()
         End If
     End Sub
 
@@ -180,6 +184,7 @@ Public Class Form1
             CalculateMethod()
         Else
             Input_Txt_20_cedis.Text = 0
+            Input_Txt_20_cedis.SelectAll()
         End If
     End Sub
 
@@ -188,6 +193,7 @@ Public Class Form1
             CalculateMethod()
         Else
             Input_Txt_10_cedis.Text = 0
+            Input_Txt_10_cedis.SelectAll()
         End If
     End Sub
 
@@ -196,6 +202,7 @@ Public Class Form1
             CalculateMethod()
         Else
             Input_Txt_5_cedis.Text = 0
+            Input_Txt_5_cedis.SelectAll()
         End If
     End Sub
 
@@ -204,6 +211,7 @@ Public Class Form1
             CalculateMethod()
         Else
             Input_Txt_2_cedis.Text = 0
+            Input_Txt_2_cedis.SelectAll()
         End If
     End Sub
 
@@ -212,6 +220,7 @@ Public Class Form1
             CalculateMethod()
         Else
             Input_Txt_1_cedis.Text = 0
+            Input_Txt_1_cedis.SelectAll()
         End If
     End Sub
 
@@ -220,6 +229,7 @@ Public Class Form1
             CalculateMethod()
         Else
             Input_Txt_50_pass.Text = 0
+            Input_Txt_50_pass.SelectAll()
         End If
     End Sub
 
@@ -228,6 +238,7 @@ Public Class Form1
             CalculateMethod()
         Else
             Input_Txt_20_pass.Text = 0
+            Input_Txt_20_pass.SelectAll()
         End If
     End Sub
 
@@ -236,6 +247,7 @@ Public Class Form1
             CalculateMethod()
         Else
             Input_Txt_10_pass.Text = 0
+            Input_Txt_10_pass.SelectAll()
         End If
     End Sub
 

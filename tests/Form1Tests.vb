@@ -32,6 +32,10 @@ Public Class Form1Tests
             Assert.Equal("602", window.Label2.Text)
             Assert.Equal("0", window.Input_Txt_10_cedis.Text)
             Assert.Empty(messages)
+
+            ' A digit typed next replaces the 0 instead of going before it.
+            window.Input_Txt_10_cedis.SelectedText = "5"
+            Assert.Equal({"5", "50", "652"}, {window.Input_Txt_10_cedis.Text, window.Txt_10_cedis.Text, window.Label2.Text})
         End Using
     End Sub
 

@@ -35,11 +35,11 @@ Public Class Form1
         ' to two places.
         Label2.Text = Math.Round(calculationResult, 2) 'Output Calculation
 
-        ' With a zero total, Label6 keeps its previous words and the message box appears on every
-        ' edit.
+        ' A zero total clears the words and asks for an amount.
         If Val(Label2.Text) > 0 Then
             Label6.Text = NumberToWord(Val(Label2.Text))  'Convert to Words
         Else
+            Label6.Text = ""
             MessageBox.Show("Please enter any amount")
         End If
 

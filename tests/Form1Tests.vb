@@ -42,10 +42,12 @@ Public Class Form1Tests
     <Fact>
     Sub AZeroTotalAsksForAnAmount()
         Using window As New Form1
+            window.Input_Txt_5_cedis.Text = "2"
             Dim messages = CloseEach(Sub() window.Input_Txt_5_cedis.Text = "0")
 
             Assert.Equal({"Please enter any amount"}, messages)
             Assert.Equal("0", window.Label2.Text)
+            Assert.Equal("", window.Label6.Text)
         End Using
     End Sub
 

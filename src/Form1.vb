@@ -4,6 +4,9 @@
 ''' </summary>
 Public Class Form1
 
+    ''' <summary>True while Reset clears the count boxes.</summary>
+    Private resetting As Boolean
+
     ''' <summary>
     ''' Recomputes every line and the total from all eleven count boxes. Each count box's
     ''' TextChanged handler calls this after every edit.
@@ -35,12 +38,12 @@ Public Class Form1
         ' to two places.
         Label2.Text = Math.Round(calculationResult, 2) 'Output Calculation
 
-        ' A zero total clears the words and asks for an amount.
+        ' A zero total clears the words and, unless Reset is clearing the boxes, asks for an amount.
         If Val(Label2.Text) > 0 Then
             Label6.Text = NumberToWord(Val(Label2.Text))  'Convert to Words
         Else
             Label6.Text = ""
-            MessageBox.Show("Please enter any amount")
+            If Not resetting Then MessageBox.Show("Please enter any amount")
         End If
 
 
@@ -264,7 +267,8 @@ Public Class Form1
         Txt_20_pass.Text = "-"
         Txt_10_pass.Text = "-"
         ' Clearing the inputs raises TextChanged. Each box therefore becomes 0 and recalculates,
-        ' which overwrites the "-" set above, and each zero-total recalculation shows the message.
+        ' which overwrites the "-" set above; no zero-total recalculation shows the message meanwhile.
+        resetting = True
         Input_Txt_200_cedis.Text = ""
         Input_Txt_100_cedis.Text = ""
         Input_Txt_50_cedis.Text = ""
@@ -276,6 +280,7 @@ Public Class Form1
         Input_Txt_50_pass.Text = ""
         Input_Txt_20_pass.Text = ""
         Input_Txt_10_pass.Text = ""
+        resetting = False
         ' Setting the placeholder raises the combo boxes' TextChanged, which writes "Select
         ' Currency" into Txt_Comment. The next lines must clear it afterwards.
         CBox_InitialCurrency.Text = "...Select..."

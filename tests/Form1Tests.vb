@@ -82,9 +82,10 @@ Public Class Form1Tests
             window.CBox_InitialCurrency.Text = "GHȻ"
             window.CBox_FinalCurrency.Text = "EUR"
 
-            CloseEach(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).
+            Dim messages = CloseEach(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).
                 Invoke(window.Lbl_Reset, {EventArgs.Empty}))
 
+            Assert.Empty(messages)
             Assert.All({window.Input_Txt_200_cedis, window.Input_Txt_50_pass}, Sub(box) Assert.Equal("0", box.Text))
             Assert.All({window.Txt_200_cedis, window.Txt_50_pass, window.Txt_1_cedi, window.Label2}, Sub(line) Assert.Equal("0", line.Text))
             Assert.Equal({"...Select...", "...Select..."}, {window.CBox_InitialCurrency.Text, window.CBox_FinalCurrency.Text})

@@ -221,7 +221,7 @@ Partial Class Form1
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(217, 37)
         Me.Label6.TabIndex = 3
-        Me.Label6.Text = "Label6"
+        Me.Label6.Text = ""
         '
         'Panel3
         '
@@ -245,7 +245,7 @@ Partial Class Form1
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(137, 48)
         Me.Label2.TabIndex = 0
-        Me.Label2.Text = "60000.00"
+        Me.Label2.Text = "0"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Panel1

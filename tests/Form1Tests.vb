@@ -21,6 +21,9 @@ Public Class Form1Tests
     <Fact>
     Sub CountsGiveEachLineAndTheTotal()
         Using window As New Form1
+            ' Nothing counted yet: a zero total, with no words.
+            Assert.Equal({"0", ""}, {window.Label2.Text, window.Label6.Text})
+
             Dim messages = CloseEach(
                 Sub()
                     window.Input_Txt_200_cedis.Text = "3"

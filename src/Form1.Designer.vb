@@ -22,7 +22,7 @@ Partial Class Form1
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Me.MAinPagePanel = New System.Windows.Forms.Panel()
+        Me.MainPagePanel = New System.Windows.Forms.Panel()
         Me.Panel6 = New System.Windows.Forms.Panel()
         Me.Txt_Comment = New System.Windows.Forms.Label()
         Me.Txt_FinalAmt = New System.Windows.Forms.TextBox()
@@ -74,7 +74,7 @@ Partial Class Form1
         Me.TopTitlebarPanel1 = New System.Windows.Forms.Panel()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.BTN_Setting = New System.Windows.Forms.Button()
-        Me.MAinPagePanel.SuspendLayout()
+        Me.MainPagePanel.SuspendLayout()
         Me.Panel6.SuspendLayout()
         Me.Panel2.SuspendLayout()
         Me.Panel5.SuspendLayout()
@@ -85,17 +85,17 @@ Partial Class Form1
         Me.TopTitlebarPanel1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'MAinPagePanel
+        'MainPagePanel
         '
-        Me.MAinPagePanel.Controls.Add(Me.Panel6)
-        Me.MAinPagePanel.Controls.Add(Me.Panel2)
-        Me.MAinPagePanel.Controls.Add(Me.Panel1)
-        Me.MAinPagePanel.Controls.Add(Me.TopTitlebarPanel1)
-        Me.MAinPagePanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.MAinPagePanel.Location = New System.Drawing.Point(0, 0)
-        Me.MAinPagePanel.Name = "MAinPagePanel"
-        Me.MAinPagePanel.Size = New System.Drawing.Size(424, 701)
-        Me.MAinPagePanel.TabIndex = 0
+        Me.MainPagePanel.Controls.Add(Me.Panel6)
+        Me.MainPagePanel.Controls.Add(Me.Panel2)
+        Me.MainPagePanel.Controls.Add(Me.Panel1)
+        Me.MainPagePanel.Controls.Add(Me.TopTitlebarPanel1)
+        Me.MainPagePanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MainPagePanel.Location = New System.Drawing.Point(0, 0)
+        Me.MainPagePanel.Name = "MainPagePanel"
+        Me.MainPagePanel.Size = New System.Drawing.Size(424, 701)
+        Me.MainPagePanel.TabIndex = 0
         '
         'Panel6
         '
@@ -875,14 +875,14 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoValidate = System.Windows.Forms.AutoValidate.EnableAllowFocusChange
         Me.ClientSize = New System.Drawing.Size(424, 701)
-        Me.Controls.Add(Me.MAinPagePanel)
+        Me.Controls.Add(Me.MainPagePanel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.MaximizeBox = False
         Me.Name = "Form1"
         Me.Opacity = 0.9R
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "NorsaTra © 2020"
-        Me.MAinPagePanel.ResumeLayout(False)
+        Me.MainPagePanel.ResumeLayout(False)
         Me.Panel6.ResumeLayout(False)
         Me.Panel6.PerformLayout()
         Me.Panel2.ResumeLayout(False)
@@ -897,7 +897,7 @@ Partial Class Form1
 
     End Sub
 
-    Friend WithEvents MAinPagePanel As Panel
+    Friend WithEvents MainPagePanel As Panel
     Friend WithEvents Panel2 As Panel
     Friend WithEvents Panel1 As Panel
     Friend WithEvents TableLayoutPanel1 As TableLayoutPanel

@@ -33,9 +33,9 @@ Partial Class Form1
         Me.Panel5 = New System.Windows.Forms.Panel()
         Me.Lbl_Reset = New System.Windows.Forms.Label()
         Me.Panel4 = New System.Windows.Forms.Panel()
-        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Lbl_TotalInWords = New System.Windows.Forms.Label()
         Me.Panel3 = New System.Windows.Forms.Panel()
-        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Lbl_Total = New System.Windows.Forms.Label()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -204,30 +204,30 @@ Partial Class Form1
         'Panel4
         '
         Me.Panel4.BackColor = System.Drawing.Color.Transparent
-        Me.Panel4.Controls.Add(Me.Label6)
+        Me.Panel4.Controls.Add(Me.Lbl_TotalInWords)
         Me.Panel4.Dock = System.Windows.Forms.DockStyle.Right
         Me.Panel4.Location = New System.Drawing.Point(59, 0)
         Me.Panel4.Name = "Panel4"
         Me.Panel4.Size = New System.Drawing.Size(226, 50)
         Me.Panel4.TabIndex = 4
         '
-        'Label6
+        'Lbl_TotalInWords
         '
-        Me.Label6.BackColor = System.Drawing.Color.Transparent
-        Me.Label6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Label6.Font = New System.Drawing.Font("Century Gothic", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.Label6.ForeColor = System.Drawing.Color.MidnightBlue
-        Me.Label6.Location = New System.Drawing.Point(5, 10)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(217, 37)
-        Me.Label6.TabIndex = 3
-        Me.Label6.Text = ""
+        Me.Lbl_TotalInWords.BackColor = System.Drawing.Color.Transparent
+        Me.Lbl_TotalInWords.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Lbl_TotalInWords.Font = New System.Drawing.Font("Century Gothic", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.Lbl_TotalInWords.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Lbl_TotalInWords.Location = New System.Drawing.Point(5, 10)
+        Me.Lbl_TotalInWords.Name = "Lbl_TotalInWords"
+        Me.Lbl_TotalInWords.Size = New System.Drawing.Size(217, 37)
+        Me.Lbl_TotalInWords.TabIndex = 3
+        Me.Lbl_TotalInWords.Text = ""
         '
         'Panel3
         '
         Me.Panel3.BackColor = System.Drawing.Color.Teal
         Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel3.Controls.Add(Me.Label2)
+        Me.Panel3.Controls.Add(Me.Lbl_Total)
         Me.Panel3.Dock = System.Windows.Forms.DockStyle.Right
         Me.Panel3.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.0!)
         Me.Panel3.ForeColor = System.Drawing.SystemColors.Control
@@ -236,17 +236,17 @@ Partial Class Form1
         Me.Panel3.Size = New System.Drawing.Size(139, 50)
         Me.Panel3.TabIndex = 2
         '
-        'Label2
+        'Lbl_Total
         '
-        Me.Label2.Dock = System.Windows.Forms.DockStyle.Right
-        Me.Label2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.0!, System.Drawing.FontStyle.Bold)
-        Me.Label2.Location = New System.Drawing.Point(0, 0)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(137, 48)
-        Me.Label2.TabIndex = 0
-        Me.Label2.Text = "0"
-        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Lbl_Total.Dock = System.Windows.Forms.DockStyle.Right
+        Me.Lbl_Total.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Lbl_Total.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.0!, System.Drawing.FontStyle.Bold)
+        Me.Lbl_Total.Location = New System.Drawing.Point(0, 0)
+        Me.Lbl_Total.Name = "Lbl_Total"
+        Me.Lbl_Total.Size = New System.Drawing.Size(137, 48)
+        Me.Lbl_Total.TabIndex = 0
+        Me.Lbl_Total.Text = "0"
+        Me.Lbl_Total.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Panel1
         '
@@ -935,10 +935,10 @@ Partial Class Form1
     Friend WithEvents Input_Txt_20_pass As TextBox
     Friend WithEvents Input_Txt_10_pass As TextBox
     Friend WithEvents TopTitlebarPanel1 As Panel
-    Friend WithEvents Label2 As Label
+    Friend WithEvents Lbl_Total As Label
     Friend WithEvents Panel3 As Panel
     Friend WithEvents Label4 As Label
-    Friend WithEvents Label6 As Label
+    Friend WithEvents Lbl_TotalInWords As Label
     Friend WithEvents Panel5 As Panel
     Friend WithEvents Lbl_Reset As Label
     Friend WithEvents Panel4 As Panel

@@ -36,13 +36,13 @@ Public Class Form1
 
         ' Val works in Double, so a sum of tenths can carry binary noise. Rounding keeps the total
         ' to two places.
-        Label2.Text = Math.Round(calculationResult, 2) 'Output Calculation
+        Lbl_Total.Text = Math.Round(calculationResult, 2) 'Output Calculation
 
         ' A zero total clears the words and, unless Reset is clearing the boxes, asks for an amount.
-        If Val(Label2.Text) > 0 Then
-            Label6.Text = NumberToWord(Val(Label2.Text))  'Convert to Words
+        If Val(Lbl_Total.Text) > 0 Then
+            Lbl_TotalInWords.Text = NumberToWord(Val(Lbl_Total.Text))  'Convert to Words
         Else
-            Label6.Text = ""
+            Lbl_TotalInWords.Text = ""
             If Not resetting Then MessageBox.Show("Please enter any amount")
         End If
 

@@ -22,7 +22,7 @@ Public Class Form1Tests
     Sub CountsGiveEachLineAndTheTotal()
         Using window As New Form1
             ' Nothing counted yet: a zero total, with no words.
-            Assert.Equal({"0", ""}, {window.Label2.Text, window.Label6.Text})
+            Assert.Equal({"0", ""}, {window.Lbl_Total.Text, window.Lbl_TotalInWords.Text})
 
             Dim messages = CloseEach(
                 Sub()
@@ -32,13 +32,13 @@ Public Class Form1Tests
                 End Sub)
 
             Assert.Equal({"600", "2", "0"}, {window.Txt_200_cedis.Text, window.Txt_50_pass.Text, window.Txt_10_cedis.Text})
-            Assert.Equal("602", window.Label2.Text)
+            Assert.Equal("602", window.Lbl_Total.Text)
             Assert.Equal("0", window.Input_Txt_10_cedis.Text)
             Assert.Empty(messages)
 
             ' A digit typed next replaces the 0 instead of going before it.
             window.Input_Txt_10_cedis.SelectedText = "5"
-            Assert.Equal({"5", "50", "652"}, {window.Input_Txt_10_cedis.Text, window.Txt_10_cedis.Text, window.Label2.Text})
+            Assert.Equal({"5", "50", "652"}, {window.Input_Txt_10_cedis.Text, window.Txt_10_cedis.Text, window.Lbl_Total.Text})
         End Using
     End Sub
 
@@ -49,8 +49,8 @@ Public Class Form1Tests
             Dim messages = CloseEach(Sub() window.Input_Txt_5_cedis.Text = "0")
 
             Assert.Equal({"Please enter any amount"}, messages)
-            Assert.Equal("0", window.Label2.Text)
-            Assert.Equal("", window.Label6.Text)
+            Assert.Equal("0", window.Lbl_Total.Text)
+            Assert.Equal("", window.Lbl_TotalInWords.Text)
         End Using
     End Sub
 
@@ -72,7 +72,7 @@ Public Class Form1Tests
             For i = 0 To counts.Length - 1
                 If counts(i) <> "" Then boxes(i).Text = counts(i)
             Next
-            Return window.Label6.Text
+            Return window.Lbl_TotalInWords.Text
         End Using
     End Function
 
@@ -90,7 +90,7 @@ Public Class Form1Tests
 
             Assert.Empty(messages)
             Assert.All({window.Input_Txt_200_cedis, window.Input_Txt_50_pass}, Sub(box) Assert.Equal("0", box.Text))
-            Assert.All({window.Txt_200_cedis, window.Txt_50_pass, window.Txt_1_cedi, window.Label2}, Sub(line) Assert.Equal("0", line.Text))
+            Assert.All({window.Txt_200_cedis, window.Txt_50_pass, window.Txt_1_cedi, window.Lbl_Total}, Sub(line) Assert.Equal("0", line.Text))
             Assert.Equal({"...Select...", "...Select..."}, {window.CBox_InitialCurrency.Text, window.CBox_FinalCurrency.Text})
             Assert.Equal("", window.Txt_Comment.Text)
         End Using
